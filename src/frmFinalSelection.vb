@@ -111,7 +111,8 @@ Public Class frmFinalSelection
 
                 Hide()
             Case Else
-                ' Checkbox n copies its own text plus question and answer index n - 1.
+                ' Checkbox n copies its own text plus question and answer index n - 1 into slot
+                ' cat - 1, and cat moves on to the next slot.
                 Select Case topicNumber
                     Case 1
                         finalRoundTopics(cat - 1) = ckbFinal1.Text
@@ -162,6 +163,7 @@ Public Class frmFinalSelection
                         finalRound(cat - 1) = finalQuestions(11)
                         finalRoundAnswers(cat - 1) = finalAnswers(11)
                 End Select
+                cat = cat + 1
 
         End Select
 

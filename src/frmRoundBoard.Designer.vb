@@ -335,6 +335,7 @@ Partial Class frmRoundBoard
         Me.btnSubjectChoice2.TabIndex = 29
         Me.btnSubjectChoice2.Text = "Button2"
         Me.btnSubjectChoice2.UseVisualStyleBackColor = True
+        Me.btnSubjectChoice2.Visible = False
         '
         'txtSubjectAnswerB
         '

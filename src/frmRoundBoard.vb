@@ -118,8 +118,8 @@ Public Class frmRoundBoard
 
     ''' <summary>
     ''' Each click records the answer for the current row and shows the next statement. Any question
-    ''' value other than 1, 2 or 3 is treated as row D. Row D also stops both timers and hides the
-    ''' buttons, so question never goes past 4.
+    ''' value other than 1, 2 or 3 is treated as row D. Row D also stops both timers, hides the
+    ''' buttons and shows the Count button, so question never goes past 4.
     ''' </summary>
     Private Sub btnTrue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrue.Click
         If question = 1 Then
@@ -164,6 +164,7 @@ Public Class frmRoundBoard
             timSeconds.Enabled = False
             btnTrue.Visible = False
             btnFalse.Visible = False
+            btnCountChangeReveal.Visible = True
         End If
     End Sub
     ''' <summary>
@@ -211,6 +212,7 @@ Public Class frmRoundBoard
             timSeconds.Enabled = False
             btnTrue.Visible = False
             btnFalse.Visible = False
+            btnCountChangeReveal.Visible = True
         End If
     End Sub
     ''' <summary>
@@ -245,9 +247,9 @@ Public Class frmRoundBoard
 
     ''' <summary>
     ''' One button drives the scoring flow, keyed on its own text. "Count" scores the answers and
-    ''' then sets the text to "Reveal" when all four are correct, or "Change" when one to three are
-    ''' correct. With none correct the text stays "Count". Any text other than Count or Reveal falls
-    ''' to the final branch.
+    ''' then sets the text to "Reveal" when all four are correct, or "Change" when none to three are
+    ''' correct. "Reveal" shows the subjects' choice buttons and sets the text to "Change". Any text
+    ''' other than Count or Reveal falls to the final branch.
     ''' </summary>
     Private Sub btnCount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountChangeReveal.Click
         If btnCountChangeReveal.Text = "Count" Then
@@ -267,6 +269,7 @@ Public Class frmRoundBoard
                     correct = correct + 1
                 End If
             Next
+            lblCorrect.Text = correct
             If correct = 4 Then
                 My.Computer.Audio.Play(My.Resources.Perfection_sound_in_round, AudioPlayMode.WaitToComplete)
                 lblCorrect.BackColor = Color.Green
@@ -280,9 +283,8 @@ Public Class frmRoundBoard
                     txtSubjectAnswerC.Visible = True
                     txtSubjectAnswerD.Visible = True
                     ' With no correct answers, each subject answer is set to the opposite of the
-                    ' player's. index is left at 3 when this loop ends, which selects row D in the
-                    ' final branch. index is assigned nowhere else, so otherwise the final branch
-                    ' uses 0.
+                    ' player's. index runs through the rows here and is set back to 0 after, so
+                    ' the final branch starts from row A.
                     For i As Integer = 0 To 3
                         index = i
                         If playerAnswer(i) = "True" Then
@@ -311,6 +313,8 @@ Public Class frmRoundBoard
                             End Select
                         End If
                     Next
+                    index = 0
+                    btnCountChangeReveal.Text = "Change"
                 Else
                     My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
                     lblCorrect.BackColor = Color.Red
@@ -325,10 +329,11 @@ Public Class frmRoundBoard
             btnSubjectChoice2.Visible = True
             btnSubjectChoice3.Visible = True
             btnSubjectChoice4.Visible = True
+            btnCountChangeReveal.Text = "Change"
         Else
-            ' Colours the one row chosen by index. The statement box turns green when key(index)
-            ' is "True". Each answer box turns green when it matches key(index) and red when it
-            ' does not.
+            ' Colours the row chosen by index, then moves index on, so each click reveals the next
+            ' row. The statement box turns green when key(index) is "True" and red otherwise. Each
+            ' answer box turns green when it matches key(index) and red when it does not.
             Select Case index
                 Case 0
                     If key(index) = "True" Then
@@ -345,20 +350,20 @@ Public Class frmRoundBoard
                                 My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
                                 txtSubjectAnswerA.BackColor = Color.Red
                             End If
+                        End If
+                    Else
+                        txtStatementA.BackColor = Color.Red
+                        If playerAnswer(index) = key(index) Then
+                            txtAnswerA.BackColor = Color.Green
                         Else
-                            txtStatementA.BackColor = Color.Red
-                            If playerAnswer(index) = key(index) Then
-                                txtAnswerA.BackColor = Color.Green
+                            txtAnswerA.BackColor = Color.Red
+                        End If
+                        If txtSubjectAnswerA.Visible = True Then
+                            If subjectsAnswer(index) = key(index) Then
+                                txtSubjectAnswerA.BackColor = Color.Green
                             Else
-                                txtAnswerA.BackColor = Color.Red
-                            End If
-                            If txtSubjectAnswerA.Visible = True Then
-                                If subjectsAnswer(index) = key(index) Then
-                                    txtSubjectAnswerA.BackColor = Color.Green
-                                Else
-                                    My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
-                                    txtSubjectAnswerA.BackColor = Color.Red
-                                End If
+                                My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
+                                txtSubjectAnswerA.BackColor = Color.Red
                             End If
                         End If
                     End If
@@ -381,22 +386,22 @@ Public Class frmRoundBoard
                                 End If
                                 txtSubjectAnswerB.BackColor = Color.Red
                             End If
+                        End If
+                    Else
+                        txtStatementB.BackColor = Color.Red
+                        If playerAnswer(index) = key(index) Then
+                            txtAnswerB.BackColor = Color.Green
                         Else
-                            txtStatementB.BackColor = Color.Red
-                            If playerAnswer(index) = key(index) Then
-                                txtAnswerB.BackColor = Color.Green
+                            txtAnswerB.BackColor = Color.Red
+                        End If
+                        If txtSubjectAnswerB.Visible = True Then
+                            If subjectsAnswer(index) = key(index) Then
+                                txtSubjectAnswerB.BackColor = Color.Green
                             Else
-                                txtAnswerB.BackColor = Color.Red
-                            End If
-                            If txtSubjectAnswerB.Visible = True Then
-                                If subjectsAnswer(index) = key(index) Then
-                                    txtSubjectAnswerB.BackColor = Color.Green
-                                Else
-                                    If txtSubjectAnswerA.BackColor <> Color.Red Then
-                                        My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
-                                    End If
-                                    txtSubjectAnswerB.BackColor = Color.Red
+                                If txtSubjectAnswerA.BackColor <> Color.Red Then
+                                    My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
                                 End If
+                                txtSubjectAnswerB.BackColor = Color.Red
                             End If
                         End If
                     End If
@@ -419,22 +424,22 @@ Public Class frmRoundBoard
                                 End If
                                 txtSubjectAnswerC.BackColor = Color.Red
                             End If
+                        End If
+                    Else
+                        txtStatementC.BackColor = Color.Red
+                        If playerAnswer(index) = key(index) Then
+                            txtAnswerC.BackColor = Color.Green
                         Else
-                            txtStatementC.BackColor = Color.Red
-                            If playerAnswer(index) = key(index) Then
-                                txtAnswerC.BackColor = Color.Green
+                            txtAnswerC.BackColor = Color.Red
+                        End If
+                        If txtSubjectAnswerC.Visible = True Then
+                            If subjectsAnswer(index) = key(index) Then
+                                txtSubjectAnswerC.BackColor = Color.Green
                             Else
-                                txtAnswerC.BackColor = Color.Red
-                            End If
-                            If txtSubjectAnswerC.Visible = True Then
-                                If subjectsAnswer(index) = key(index) Then
-                                    txtSubjectAnswerC.BackColor = Color.Green
-                                Else
-                                    If txtSubjectAnswerA.BackColor <> Color.Red Or txtSubjectAnswerB.BackColor <> Color.Red Then
-                                        My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
-                                    End If
-                                    txtSubjectAnswerC.BackColor = Color.Red
+                                If txtSubjectAnswerA.BackColor <> Color.Red Or txtSubjectAnswerB.BackColor <> Color.Red Then
+                                    My.Computer.Audio.Play(My.Resources.not_perfection_sound, AudioPlayMode.WaitToComplete)
                                 End If
+                                txtSubjectAnswerC.BackColor = Color.Red
                             End If
                         End If
                     End If
@@ -453,19 +458,19 @@ Public Class frmRoundBoard
                                 ' Row D plays no sound on a miss.
                                 txtSubjectAnswerD.BackColor = Color.Red
                             End If
+                        End If
+                    Else
+                        txtStatementD.BackColor = Color.Red
+                        If playerAnswer(index) = key(index) Then
+                            txtAnswerD.BackColor = Color.Green
                         Else
-                            txtStatementD.BackColor = Color.Red
-                            If playerAnswer(index) = key(index) Then
-                                txtAnswerD.BackColor = Color.Green
+                            txtAnswerD.BackColor = Color.Red
+                        End If
+                        If txtSubjectAnswerD.Visible = True Then
+                            If subjectsAnswer(index) = key(index) Then
+                                txtSubjectAnswerD.BackColor = Color.Green
                             Else
-                                txtAnswerD.BackColor = Color.Red
-                            End If
-                            If txtSubjectAnswerD.Visible = True Then
-                                If subjectsAnswer(index) = key(index) Then
-                                    txtSubjectAnswerD.BackColor = Color.Green
-                                Else
-                                    txtSubjectAnswerD.BackColor = Color.Red
-                                End If
+                                txtSubjectAnswerD.BackColor = Color.Red
                             End If
                         End If
                     End If
@@ -475,6 +480,7 @@ Public Class frmRoundBoard
                         frmFinalSelection.Show()
                     End If
             End Select
+            index = index + 1
         End If
     End Sub
 

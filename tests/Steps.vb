@@ -53,9 +53,10 @@ Module Steps
         StartRound()
     End Sub
 
-    Sub Answer(board As Object, ParamArray answers As Boolean())
+    ''' <summary>Clicks a board's True or False button for each answer in turn.</summary>
+    Sub Answer(board As Form, ParamArray answers As Boolean())
         For Each isTrue In answers
-            If isTrue Then board.btnTrue.PerformClick() Else board.btnFalse.PerformClick()
+            CType(board.Controls(If(isTrue, "btnTrue", "btnFalse")), Button).PerformClick()
         Next
     End Sub
 
