@@ -58,6 +58,8 @@ Public Class frmContestentsPart1
         Else
             timRandomClock.Enabled = False
             StartRandomGeneratorToolStripMenuItem.Enabled = False
+            ' The three contestants not picked, in label order, become the subjects.
+            subjects = players.Where(Function(name, index) index < 4 AndAlso index <> player - 1).ToArray()
             My.Computer.Audio.Play(My.Resources.Random_Sound_Effeffect_selected, AudioPlayMode.Background)
         End If
     End Sub

@@ -616,6 +616,7 @@ Partial Class frmFinalBoard
         Me.lblPlayer.Size = New System.Drawing.Size(91, 31)
         Me.lblPlayer.TabIndex = 68
         Me.lblPlayer.Text = "Player"
+        Me.lblPlayer.Visible = False
         '
         'lblSubject
         '

@@ -65,6 +65,12 @@ Public Class frmFinalBoard
     '''''' GENERAL MENU LOGIC ''''''''''
     ''''''''''''''''''''''''''''''''''''
 
+    Private Sub RoundTransitionMusicToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RoundTransitionMusicToolStripMenuItem.Click
+        My.Computer.Audio.Play(My.Resources.Transision_Music, AudioPlayMode.Background)
+        frmJackpotResults.Show()
+        Me.Hide()
+    End Sub
+
     Private Sub AboutOtakuPerfectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutOtakuPerfectionToolStripMenuItem.Click
         MessageBox.Show("Otaku Perfection Verson 1.0. (c) 2014 Bluecrest Media. All rights reserved. Check us out at: http://quizgame.example", "About Otaku Perfection.")
     End Sub
@@ -117,6 +123,7 @@ Public Class frmFinalBoard
     Private Sub btnTrue_Click(sender As Object, e As EventArgs) Handles btnTrue.Click
 
         'display true for the buttons
+        playerAnswers(count - 1) = "True"
         Select Case count
             ' count picks the answer box, not the button that was clicked, so answers always fill
             ' A to F in order; the first click fills A whatever statement was opened.
@@ -161,6 +168,7 @@ Public Class frmFinalBoard
     Private Sub btnFalse_Click(sender As Object, e As EventArgs) Handles btnFalse.Click
 
         'display false for the buttons
+        playerAnswers(count - 1) = "False"
         Select Case count
             Case 1
                 txtAnswerA.Text = "False"
@@ -211,6 +219,7 @@ Public Class frmFinalBoard
         'make the textboxs visible 
         lblPlayer.Visible = True
         lblSubject.Visible = True
+        ChangeAnswersToolStripMenuItem.Visible = True
 
         ' The taken subject's slot is blanked; the menu item keeps showing the name, and
         ' lblSubject holds it as "& name".
@@ -226,6 +235,7 @@ Public Class frmFinalBoard
         'make the textboxs visible
         lblPlayer.Visible = True
         lblSubject.Visible = True
+        ChangeAnswersToolStripMenuItem.Visible = True
 
         subjects(1) = ""
 
@@ -239,6 +249,7 @@ Public Class frmFinalBoard
         'make the textboxs visible
         lblPlayer.Visible = True
         lblSubject.Visible = True
+        ChangeAnswersToolStripMenuItem.Visible = True
 
         subjects(2) = ""
 
@@ -286,6 +297,7 @@ Public Class frmFinalBoard
                     helpAnswers(0) = "True"
                 End If
                 txtSubjectAnswerA.Text = helpAnswers(0)
+                txtSubjectAnswerA.Visible = True
             Case 2
                 If txtAnswerB.Text = "True" Then
                     helpAnswers(1) = "False"
@@ -293,6 +305,7 @@ Public Class frmFinalBoard
                     helpAnswers(1) = "True"
                 End If
                 txtSubjectAnswerB.Text = helpAnswers(1)
+                txtSubjectAnswerB.Visible = True
             Case 3
                 If txtAnswerC.Text = "True" Then
                     helpAnswers(2) = "False"
@@ -300,6 +313,7 @@ Public Class frmFinalBoard
                     helpAnswers(2) = "True"
                 End If
                 txtSubjectAnswerC.Text = helpAnswers(2)
+                txtSubjectAnswerC.Visible = True
             Case 4
                 If txtAnswerD.Text = "True" Then
                     helpAnswers(3) = "False"
@@ -307,6 +321,7 @@ Public Class frmFinalBoard
                     helpAnswers(3) = "True"
                 End If
                 txtSubjectAnswerD.Text = helpAnswers(3)
+                txtSubjectAnswerD.Visible = True
             Case 5
                 If txtAnswerE.Text = "True" Then
                     helpAnswers(4) = "False"
@@ -314,6 +329,7 @@ Public Class frmFinalBoard
                     helpAnswers(4) = "True"
                 End If
                 txtSubjectAnswerE.Text = helpAnswers(4)
+                txtSubjectAnswerE.Visible = True
             Case 6
                 If txtAnswerF.Text = "True" Then
                     helpAnswers(5) = "False"
@@ -321,6 +337,7 @@ Public Class frmFinalBoard
                     helpAnswers(5) = "True"
                 End If
                 txtSubjectAnswerF.Text = helpAnswers(5)
+                txtSubjectAnswerF.Visible = True
         End Select
     End Sub
 

@@ -22,6 +22,12 @@ Public Class frmFinalTopics
         lblFinal6.Text = final(5)
     End Sub
 
+    Private Sub RoundTransitionMusicToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RoundTransitionMusicToolStripMenuItem.Click
+        My.Computer.Audio.Play(My.Resources.Transision_Music, AudioPlayMode.Background)
+        frmFinalBoard.Show()
+        Me.Hide()
+    End Sub
+
     Private Sub AboutOtakuPerfectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutOtakuPerfectionToolStripMenuItem.Click
         MessageBox.Show("Otaku Perfection Verson 1.0. (c) 2014 MileFen Productions. All rights reserved. Check us out at: http://otakuperfection.example", "About Otaku Perfection.")
     End Sub

@@ -19,7 +19,7 @@ Module Runner
         Dim passed As Integer = 0, failed As Integer = 0
         Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
         AddHandler clock.Tick, AddressOf AnswerDialogs
-        For Each fixture In {GetType(StartTests), GetType(RoundTests)}
+        For Each fixture In {GetType(StartTests), GetType(RoundTests), GetType(FinalTests)}
             For Each test In fixture.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).OrderBy(Function(m) m.MetadataToken)
                 Try
                     test.Invoke(Activator.CreateInstance(fixture), Nothing)

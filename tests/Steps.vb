@@ -73,4 +73,13 @@ Module Steps
             box.Checked = True
         Next
     End Sub
+
+    ''' <summary>From the A block's names to the final board, with the samples.</summary>
+    Sub ToFinalBoard()
+        PickPlayer(Forms.frmContestentsPart1.StartRandomGeneratorToolStripMenuItem)
+        LoadGameFiles(Forms.frmContestentsPart1.MoveToGameBoardToolStripMenuItem, Sample(""))
+        StartRound()
+        ToFinalTopics()
+        Forms.frmFinalTopics.RoundTransitionMusicToolStripMenuItem.PerformClick()
+    End Sub
 End Module
