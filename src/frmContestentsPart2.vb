@@ -57,6 +57,10 @@ Public Class frmContestentsPart2
             players(3) = frmContestentsPart1.secondPart(0)
             leftovers = frmContestentsPart1.secondPart(1)
         End If
+        lblPlayer1.Text = players(0)
+        lblPlayer2.Text = players(1)
+        lblPlayer3.Text = players(2)
+        lblPlayer4.Text = players(3)
     End Sub
 
     Private Sub StartRandomGeneratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartRandomGeneratorToolStripMenuItem.Click
@@ -69,6 +73,8 @@ Public Class frmContestentsPart2
         Else
             timRandomClock.Enabled = False
             StartRandomGeneratorToolStripMenuItem.Enabled = False
+            ' The three contestants not picked, in label order, become the subjects.
+            subjects = players.Where(Function(name, index) index < 4 AndAlso index <> player - 1).ToArray()
             ' This replaces the looping sound, because a new Play stops the one already playing.
             My.Computer.Audio.Play(My.Resources.Random_Sound_Effeffect_selected, AudioPlayMode.Background)
         End If
@@ -150,6 +156,17 @@ Public Class frmContestentsPart2
     Private Sub opnFinalRoundAnswers_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundAnswers.FileOk
         opnFinalRoundAnswers.OpenFile()
         finalAnswers = File.ReadAllLines(opnFinalRoundAnswers.FileName)
+        ' The boards read the game's data from frmContestentsPart1, so this block's data goes there,
+        ' and the first game's boards are let go so that the next Show makes them anew.
+        frmContestentsPart1.statement = statement
+        frmContestentsPart1.final = final
+        frmContestentsPart1.finalStatement = finalStatement
+        frmContestentsPart1.finalAnswers = finalAnswers
+        frmContestentsPart1.subjects = subjects
+        frmRoundBoard = Nothing
+        frmFinalSelection = Nothing
+        frmFinalTopics = Nothing
+        frmFinalBoard = Nothing
         ' The prize screen opens only after all four files are read. Hide keeps this form and its
         ' Friend arrays alive.
         frmJackpotPrize.Show()

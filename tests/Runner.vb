@@ -19,7 +19,7 @@ Module Runner
         Dim passed As Integer = 0, failed As Integer = 0
         Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
         AddHandler clock.Tick, AddressOf AnswerDialogs
-        For Each fixture In {GetType(StartTests), GetType(RoundTests), GetType(FinalTests)}
+        For Each fixture In {GetType(StartTests), GetType(RoundTests), GetType(FinalTests), GetType(NextGameTests)}
             For Each test In fixture.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).OrderBy(Function(m) m.MetadataToken)
                 Try
                     test.Invoke(Activator.CreateInstance(fixture), Nothing)
@@ -29,14 +29,19 @@ Module Runner
                     failed += 1
                     Console.WriteLine("FAIL " & fixture.Name & "." & test.Name & ": " & ex.InnerException.ToString())
                 End Try
-                For Each form In GetType(MyProject.MyForms).GetProperties()
-                    form.SetValue(MyProject.Forms, Nothing)
-                Next
+                LetGoOfForms()
             Next
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
         Return If(failed = 0, 0, 1)
     End Function
+
+    ''' <summary>Disposes the default form instances, so that the next use makes them anew.</summary>
+    Sub LetGoOfForms()
+        For Each form In GetType(MyProject.MyForms).GetProperties()
+            form.SetValue(MyProject.Forms, Nothing)
+        Next
+    End Sub
 
     ReadOnly Property Forms As MyProject.MyForms
         Get

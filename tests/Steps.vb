@@ -76,8 +76,13 @@ Module Steps
 
     ''' <summary>From the A block's names to the final board, with the samples.</summary>
     Sub ToFinalBoard()
-        PickPlayer(Forms.frmContestentsPart1.StartRandomGeneratorToolStripMenuItem)
-        LoadGameFiles(Forms.frmContestentsPart1.MoveToGameBoardToolStripMenuItem, Sample(""))
+        ToFinalBoard(Forms.frmContestentsPart1.StartRandomGeneratorToolStripMenuItem, Forms.frmContestentsPart1.MoveToGameBoardToolStripMenuItem, Sample(""))
+    End Sub
+
+    ''' <summary>From a block's names to the final board: the pick, the game files, a round and the topics.</summary>
+    Sub ToFinalBoard(generator As ToolStripMenuItem, moveToGameBoard As ToolStripMenuItem, folder As String)
+        PickPlayer(generator)
+        LoadGameFiles(moveToGameBoard, folder)
         StartRound()
         ToFinalTopics()
         Forms.frmFinalTopics.RoundTransitionMusicToolStripMenuItem.PerformClick()
