@@ -123,7 +123,6 @@ Partial Class frmEnterHost
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(923, 488)
         Me.Controls.Add(Me.txtAnswer)
         Me.Controls.Add(Me.txtSample)

@@ -63,6 +63,7 @@ Public Class StartTests
         Next
         Expect("True False False False Show sample choice|True True False False Answer|True True True False Answer|" &
                "True True True True Hide|False False True True Enter Players", String.Join("|", steps), "steps")
+        Expect(True, host.ClientRectangle.Contains(host.txtSample.Bounds) And host.ClientRectangle.Contains(host.txtAnswer.Bounds), "sample on the form")
         host.btnSampleAnswerEnterPlayers.PerformClick()
         Expect(True, Forms.frmContestentsPart1.Visible, "A block shown")
         Expect(False, host.Visible, "host form hidden")
