@@ -28,7 +28,7 @@ Module Steps
     ''' <summary>Start, let the names cycle, stop.</summary>
     Sub PickPlayer(generator As ToolStripMenuItem)
         generator.PerformClick()
-        Wait(350)
+        Wait(600)
         generator.PerformClick()
     End Sub
 
