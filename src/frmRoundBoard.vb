@@ -65,6 +65,8 @@ Public Class frmRoundBoard
     ''' Nothing.
     ''' </summary>
     Private Sub StartTimerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartTimerToolStripMenuItem.Click
+        lblSeconds.Text = 45
+        lblTenths.Text = 0
         timTenths.Enabled = True
         timSeconds.Enabled = True
         txtStatementA.BackColor = Color.Blue
@@ -92,7 +94,7 @@ Public Class frmRoundBoard
                 key(2) = answer(2)
                 game(3) = pool(3)
                 key(3) = answer(3)
-                lblRound.Text = lblRound.Text & " 1"
+                lblRound.Text = "Round 1"
             Case 2
                 game(0) = pool(4)
                 key(0) = answer(4)
@@ -102,7 +104,7 @@ Public Class frmRoundBoard
                 key(2) = answer(6)
                 game(3) = pool(7)
                 key(3) = answer(7)
-                lblRound.Text = lblRound.Text & " 2"
+                lblRound.Text = "Round 2"
             Case 3
                 game(0) = pool(8)
                 key(0) = answer(8)
@@ -112,7 +114,7 @@ Public Class frmRoundBoard
                 key(2) = answer(10)
                 game(3) = pool(11)
                 key(3) = answer(11)
-                lblRound.Text = lblRound.Text & " 3"
+                lblRound.Text = "Round 3"
         End Select
     End Sub
 
@@ -237,7 +239,7 @@ Public Class frmRoundBoard
     End Sub
 
     Private Sub timSeconds_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timSeconds.Tick
-        ' Counts down from the designer value of 45.
+        ' Counts down from 45, which Start Timer sets.
         If lblSeconds.Text = 0 Then
             timSeconds.Enabled = False
         Else
@@ -258,14 +260,14 @@ Public Class frmRoundBoard
             ' repaint or take clicks meanwhile.
             My.Computer.Audio.Play(My.Resources.Show_answer_number, AudioPlayMode.WaitToComplete)
             timDelay.Enabled = True
+            correct = 0
             For i As Integer = 0 To 3
                 If playerAnswer(i) = key(i) Then
                     ' My.Computer.Audio plays one sound at a time, and each Background call
                     ' replaces the previous one. Several correct answers in a row therefore cut
                     ' each other off, and the WaitToComplete clip below replaces the last one.
                     My.Computer.Audio.Play(My.Resources.correct_answer_in_round, AudioPlayMode.Background)
-                    ' correct is a form field that nothing here resets. Each Count adds to its
-                    ' current value, and Reveal subtracts it from change.
+                    ' correct starts from 0 at each Count, and Reveal subtracts it from change.
                     correct = correct + 1
                 End If
             Next
@@ -485,7 +487,7 @@ Public Class frmRoundBoard
     End Sub
 
     Private Sub timDelay_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timDelay.Tick
-        Dim i As Integer = 0
+        Static i As Integer = 0
         If i = 50 Then
             timDelay.Enabled = False
         Else
@@ -506,6 +508,7 @@ Public Class frmRoundBoard
         Else
             txtSubjectAnswerA.Text = "True"
         End If
+        subjectsAnswer(0) = txtSubjectAnswerA.Text
         txtSubjectAnswerA.BackColor = Color.Blue
         txtSubjectAnswerA.ForeColor = Color.White
         txtSubjectAnswerA.Visible = True
@@ -514,18 +517,21 @@ Public Class frmRoundBoard
         If change = 0 Then
             If btnSubjectChoice2.Visible = True Then
                 txtSubjectAnswerB.Text = txtAnswerB.Text
+                subjectsAnswer(1) = txtSubjectAnswerB.Text
                 txtSubjectAnswerB.BackColor = Color.Blue
                 txtSubjectAnswerB.ForeColor = Color.White
                 txtSubjectAnswerB.Visible = True
             End If
             If btnSubjectChoice3.Visible = True Then
                 txtSubjectAnswerC.Text = txtAnswerC.Text
+                subjectsAnswer(2) = txtSubjectAnswerC.Text
                 txtSubjectAnswerC.BackColor = Color.Blue
                 txtSubjectAnswerC.ForeColor = Color.White
                 txtSubjectAnswerC.Visible = True
             End If
             If btnSubjectChoice4.Visible = True Then
                 txtSubjectAnswerD.Text = txtAnswerD.Text
+                subjectsAnswer(3) = txtSubjectAnswerD.Text
                 txtSubjectAnswerD.BackColor = Color.Blue
                 txtSubjectAnswerD.ForeColor = Color.White
                 txtSubjectAnswerD.Visible = True
@@ -541,6 +547,7 @@ Public Class frmRoundBoard
         Else
             txtSubjectAnswerB.Text = "True"
         End If
+        subjectsAnswer(1) = txtSubjectAnswerB.Text
         txtSubjectAnswerB.BackColor = Color.Blue
         txtSubjectAnswerB.ForeColor = Color.White
         txtSubjectAnswerB.Visible = True
@@ -549,18 +556,21 @@ Public Class frmRoundBoard
         If change = 0 Then
             If btnSubjectChoice1.Visible = True Then
                 txtSubjectAnswerA.Text = txtAnswerA.Text
+                subjectsAnswer(0) = txtSubjectAnswerA.Text
                 txtSubjectAnswerA.BackColor = Color.Blue
                 txtSubjectAnswerA.ForeColor = Color.White
                 txtSubjectAnswerA.Visible = True
             End If
             If btnSubjectChoice3.Visible = True Then
                 txtSubjectAnswerC.Text = txtAnswerC.Text
+                subjectsAnswer(2) = txtSubjectAnswerC.Text
                 txtSubjectAnswerC.BackColor = Color.Blue
                 txtSubjectAnswerC.ForeColor = Color.White
                 txtSubjectAnswerC.Visible = True
             End If
             If btnSubjectChoice4.Visible = True Then
                 txtSubjectAnswerD.Text = txtAnswerD.Text
+                subjectsAnswer(3) = txtSubjectAnswerD.Text
                 txtSubjectAnswerD.BackColor = Color.Blue
                 txtSubjectAnswerD.ForeColor = Color.White
                 txtSubjectAnswerD.Visible = True
@@ -576,6 +586,7 @@ Public Class frmRoundBoard
         Else
             txtSubjectAnswerC.Text = "True"
         End If
+        subjectsAnswer(2) = txtSubjectAnswerC.Text
         txtSubjectAnswerC.BackColor = Color.Blue
         txtSubjectAnswerC.ForeColor = Color.White
         txtSubjectAnswerC.Visible = True
@@ -584,18 +595,21 @@ Public Class frmRoundBoard
         If change = 0 Then
             If btnSubjectChoice1.Visible = True Then
                 txtSubjectAnswerA.Text = txtAnswerA.Text
+                subjectsAnswer(0) = txtSubjectAnswerA.Text
                 txtSubjectAnswerA.BackColor = Color.Blue
                 txtSubjectAnswerA.ForeColor = Color.White
                 txtSubjectAnswerA.Visible = True
             End If
             If btnSubjectChoice2.Visible = True Then
                 txtSubjectAnswerB.Text = txtAnswerB.Text
+                subjectsAnswer(1) = txtSubjectAnswerB.Text
                 txtSubjectAnswerB.BackColor = Color.Blue
                 txtSubjectAnswerB.ForeColor = Color.White
                 txtSubjectAnswerB.Visible = True
             End If
             If btnSubjectChoice4.Visible = True Then
                 txtSubjectAnswerD.Text = txtAnswerD.Text
+                subjectsAnswer(3) = txtSubjectAnswerD.Text
                 txtSubjectAnswerD.BackColor = Color.Blue
                 txtSubjectAnswerD.ForeColor = Color.White
                 txtSubjectAnswerD.Visible = True
@@ -611,6 +625,7 @@ Public Class frmRoundBoard
         Else
             txtSubjectAnswerD.Text = "True"
         End If
+        subjectsAnswer(3) = txtSubjectAnswerD.Text
         txtSubjectAnswerD.BackColor = Color.Blue
         txtSubjectAnswerD.ForeColor = Color.White
         txtSubjectAnswerD.Visible = True
@@ -619,18 +634,21 @@ Public Class frmRoundBoard
         If change = 0 Then
             If btnSubjectChoice1.Visible = True Then
                 txtSubjectAnswerA.Text = txtAnswerA.Text
+                subjectsAnswer(0) = txtSubjectAnswerA.Text
                 txtSubjectAnswerA.BackColor = Color.Blue
                 txtSubjectAnswerA.ForeColor = Color.White
                 txtSubjectAnswerA.Visible = True
             End If
             If btnSubjectChoice2.Visible = True Then
                 txtSubjectAnswerB.Text = txtAnswerB.Text
+                subjectsAnswer(1) = txtSubjectAnswerB.Text
                 txtSubjectAnswerB.BackColor = Color.Blue
                 txtSubjectAnswerB.ForeColor = Color.White
                 txtSubjectAnswerB.Visible = True
             End If
             If btnSubjectChoice3.Visible = True Then
                 txtSubjectAnswerC.Text = txtAnswerC.Text
+                subjectsAnswer(2) = txtSubjectAnswerC.Text
                 txtSubjectAnswerC.BackColor = Color.Blue
                 txtSubjectAnswerC.ForeColor = Color.White
                 txtSubjectAnswerC.Visible = True
