@@ -7,9 +7,8 @@ Public Class frmFinalSelection
     Dim finalQuestions(12) As String
     Dim finalAnswers(12) As String
     ''' <summary>
-    ''' Counts every CheckedChanged event handled, ticks and unticks alike. CheckedChanged fires on
-    ''' an untick too, so unticking a box also counts toward the six picks and records that topic
-    ''' again.
+    ''' Counts the picks. CheckedChanged fires on an untick too; an untick takes its topic back out
+    ''' of the picks and counts one fewer.
     ''' </summary>
     Dim count As Integer = 0
     Dim cat As Integer = 1
@@ -102,9 +101,21 @@ Public Class frmFinalSelection
         Call finalSelected(topicNumber)
     End Sub
     Sub finalSelected(subject As Integer)
+        Dim box As CheckBox = Controls("ckbFinal" & subject)
+        If Not box.Checked Then
+            ' The later picks move up one slot.
+            For slot As Integer = Array.IndexOf(finalRoundTopics, box.Text) To 5
+                finalRoundTopics(slot) = finalRoundTopics(slot + 1)
+                finalRound(slot) = finalRound(slot + 1)
+                finalRoundAnswers(slot) = finalRoundAnswers(slot + 1)
+            Next
+            cat = cat - 1
+            count = count - 1
+            Exit Sub
+        End If
         Select Case count
-            ' Reached on the seventh event. Counts 0 to 5 record six picks, so the tick that lands
-            ' here is not recorded.
+            ' Reached on the tick after six picks. Counts 0 to 5 record six picks, so the tick that
+            ' lands here is not recorded.
             Case 6
                 frmFinalTopics.Show()
                 frmRoundBoard.Hide()

@@ -29,6 +29,9 @@ Public Class RoundTests
         Answer(board, False)
         Expect("True False True False", String.Join(" ", board.txtAnswerA.Text, board.txtAnswerB.Text, board.txtAnswerC.Text, board.txtAnswerD.Text), "answers")
         Expect("False False True", board.timSeconds.Enabled & " " & board.btnTrue.Visible & " " & board.btnCountChangeReveal.Visible, "timer stopped, Count shown")
+        board.RoundTransitionMusicToolStripMenuItem.PerformClick()
+        board.StartTimerToolStripMenuItem.PerformClick()
+        Expect("Sushi always contains raw fish.|45.0", board.txtStatementA.Text & "|" & board.lblSeconds.Text & "." & board.lblTenths.Text, "round 2 counts down from the start")
     End Sub
 
     Public Sub CountShowsNumberRight()
@@ -94,7 +97,10 @@ Public Class RoundTests
 
     Public Sub SixFinalTopicsKept()
         ToRoundBoard()
-        ToFinalTopics()
+        ToFinalSelection()
+        Forms.frmFinalSelection.ckbFinal3.Checked = True
+        Forms.frmFinalSelection.ckbFinal3.Checked = False
+        TickTopics()
         Dim topics = Forms.frmFinalTopics
         Expect(True, topics.Visible, "final topics shown")
         Expect(False, Forms.frmRoundBoard.Visible Or Forms.frmFinalSelection.Visible, "boards hidden")

@@ -62,10 +62,18 @@ Module Steps
 
     ''' <summary>Count, reveal rows A to D, and the click after D; then six topics and one more tick.</summary>
     Sub ToFinalTopics()
+        ToFinalSelection()
+        TickTopics()
+    End Sub
+
+    Sub ToFinalSelection()
         Answer(Forms.frmRoundBoard, True, True, True, True)
         For i As Integer = 1 To 6
             Forms.frmRoundBoard.btnCountChangeReveal.PerformClick()
         Next
+    End Sub
+
+    Sub TickTopics()
         Dim boxes = {Forms.frmFinalSelection.ckbFinal2, Forms.frmFinalSelection.ckbFinal4, Forms.frmFinalSelection.ckbFinal5,
                      Forms.frmFinalSelection.ckbFinal7, Forms.frmFinalSelection.ckbFinal9, Forms.frmFinalSelection.ckbFinal12,
                      Forms.frmFinalSelection.ckbFinal1}
