@@ -66,17 +66,20 @@ Public Class frmJackpotResults
         leftovers(2) = frmFinalBoard.subjects(1)
         leftovers(3) = frmFinalBoard.subjects(2)
 
-        'Temporary Solution - an empty item takes the last one, then the list is shortened
+        'Temporary Solution - an empty item takes the last one, whose line is then left empty
         If leftovers(0) = "" Then
             leftovers(0) = leftovers(3)
-            ' ReDim Preserve to 3 keeps indexes 0-3, so four lines are written. Only the first
-            ' empty slot among 0-2 is filled from index 3.
+            leftovers(3) = ""
+            ' ReDim Preserve to 3 keeps indexes 0-3, so four lines are written, as Load Game reads
+            ' four. Only the first empty slot among 0-2 is filled from index 3.
             ReDim Preserve leftovers(3)
         ElseIf leftovers(1) = "" Then
             leftovers(1) = leftovers(3)
+            leftovers(3) = ""
             ReDim Preserve leftovers(3)
         ElseIf leftovers(2) = "" Then
             leftovers(2) = leftovers(3)
+            leftovers(3) = ""
             ReDim Preserve leftovers(3)
         Else
             'It's fine

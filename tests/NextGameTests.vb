@@ -54,4 +54,14 @@ Public Class NextGameTests
         Dim players = Forms.frmEnterPlayers
         Expect(String.Join("|", left), String.Join("|", players.txtPlayer1.Text, players.txtPlayer2.Text, players.txtPlayer3.Text, players.txtPlayer4.Text), "names loaded")
     End Sub
+
+    ''' <summary>An offer taken in the first final leaves the B block no spare player, so the last subject takes that line.</summary>
+    Public Sub GameEndAfterAnOfferWritesEachNameOnce()
+        ToNextGame(takeOffer:=True)
+        Dim block = Forms.frmContestentsPart2
+        ToFinalBoard(block.StartRandomGeneratorToolStripMenuItem, block.MoveToGameBoardToolStripMenuItem, BBlockFiles())
+        Forms.frmFinalBoard.RoundTransitionMusicToolStripMenuItem.PerformClick()
+        Forms.frmJackpotResults.GameEndToolStripMenuItem.PerformClick()
+        Expect(String.Join("|", block.subjects(2), block.subjects(0), block.subjects(1), ""), String.Join("|", File.ReadAllLines("rollover.txt")), "rollover.txt")
+    End Sub
 End Class
