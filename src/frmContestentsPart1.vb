@@ -94,7 +94,7 @@ Public Class frmContestentsPart1
     ''' chain stops and this form stays shown.
     ''' </summary>
     Private Sub opnGameFile_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles opnGameFile.FileOk
-        opnGameFile.OpenFile()
+        opnGameFile.OpenFile().Close()
         ' ReadAllLines replaces the declared array, so its length follows the file's line count
         ' rather than the size of 12.
         statement = IO.File.ReadAllLines(opnGameFile.FileName)
@@ -107,7 +107,7 @@ Public Class frmContestentsPart1
     End Sub
 
     Private Sub opnFinalRoundFile_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundFile.FileOk
-        opnFinalRoundFile.OpenFile()
+        opnFinalRoundFile.OpenFile().Close()
         final = IO.File.ReadAllLines(opnFinalRoundFile.FileName)
         finalGameQuestions()
     End Sub
@@ -118,7 +118,7 @@ Public Class frmContestentsPart1
     End Sub
 
     Private Sub opnFinalRoundQuestions_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundQuestions.FileOk
-        opnFinalRoundQuestions.OpenFile()
+        opnFinalRoundQuestions.OpenFile().Close()
         finalStatement = IO.File.ReadAllLines(opnFinalRoundQuestions.FileName)
         finalGameAnswers()
     End Sub
@@ -129,7 +129,7 @@ Public Class frmContestentsPart1
     End Sub
 
     Private Sub opnFinalRoundAnswers_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundAnswers.FileOk
-        opnFinalRoundAnswers.OpenFile()
+        opnFinalRoundAnswers.OpenFile().Close()
         finalAnswers = IO.File.ReadAllLines(opnFinalRoundAnswers.FileName)
         ' Hide, not Close, keeps this instance and its loaded arrays alive.
         frmJackpotPrize.Show()

@@ -114,7 +114,7 @@ Public Class frmContestentsPart2
     End Sub
 
     Private Sub opnGameFile_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnGameFile.FileOk
-        opnGameFile.OpenFile()
+        opnGameFile.OpenFile().Close()
         ' ReadAllLines replaces the array, so its length is the file's line count, not the
         ' declared 13.
         statement = File.ReadAllLines(opnGameFile.FileName)
@@ -130,7 +130,7 @@ Public Class frmContestentsPart2
     End Sub
 
     Private Sub opnFinalRoundFile_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundFile.FileOk
-        opnFinalRoundFile.OpenFile()
+        opnFinalRoundFile.OpenFile().Close()
         final = File.ReadAllLines(opnFinalRoundFile.FileName)
         Call finalGameQuestions()
     End Sub
@@ -142,7 +142,7 @@ Public Class frmContestentsPart2
     End Sub
 
     Private Sub opnFinalRoundQuestions_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundQuestions.FileOk
-        opnFinalRoundQuestions.OpenFile()
+        opnFinalRoundQuestions.OpenFile().Close()
         finalStatement = File.ReadAllLines(opnFinalRoundQuestions.FileName)
         Call finalGameAnswers()
     End Sub
@@ -154,7 +154,7 @@ Public Class frmContestentsPart2
     End Sub
 
     Private Sub opnFinalRoundAnswers_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnFinalRoundAnswers.FileOk
-        opnFinalRoundAnswers.OpenFile()
+        opnFinalRoundAnswers.OpenFile().Close()
         finalAnswers = File.ReadAllLines(opnFinalRoundAnswers.FileName)
         ' The boards read the game's data from frmContestentsPart1, so this block's data goes there,
         ' and the first game's boards are let go so that the next Show makes them anew.

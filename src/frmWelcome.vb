@@ -36,7 +36,7 @@ Public Class frmWelcome
     ''' Runs only when the user confirms a file; cancelling the dialog leaves players unchanged.
     ''' </summary>
     Private Sub openFile(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles opnLoadGame.FileOk
-        opnLoadGame.OpenFile()
+        opnLoadGame.OpenFile().Close()
         ' Replaces the five-slot array with a new one holding one element per line of the chosen
         ' file, so its length follows the file rather than the declaration.
         players = File.ReadAllLines(opnLoadGame.FileName)
