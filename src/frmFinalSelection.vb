@@ -101,7 +101,7 @@ Public Class frmFinalSelection
         Call finalSelected(topicNumber)
     End Sub
     Sub finalSelected(subject As Integer)
-        Dim box As CheckBox = Controls("ckbFinal" & subject)
+        Dim box As CheckBox = Controls("ckbFinal" & topicNumber)
         If Not box.Checked Then
             ' The later picks move up one slot.
             For slot As Integer = Array.IndexOf(finalRoundTopics, box.Text) To 5
