@@ -5,7 +5,7 @@ Public Class frmFinalTopics
     Friend final(6) As String, finalQuestions(6) As String, finalAnswers(6) As String
 
 
-    Private Sub frmRoundBoard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmFinalTopics_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reads frmFinalSelection's default instance, whose arrays must be filled before this form
         ' loads.
         For i = 0 To 5
