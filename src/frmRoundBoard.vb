@@ -253,7 +253,7 @@ Public Class frmRoundBoard
     ''' correct. "Reveal" shows the subjects' choice buttons and sets the text to "Change". Any text
     ''' other than Count or Reveal falls to the final branch.
     ''' </summary>
-    Private Sub btnCount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountChangeReveal.Click
+    Private Sub btnCountChangeReveal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCountChangeReveal.Click
         If btnCountChangeReveal.Text = "Count" Then
             lblCorrect.Visible = True
             ' WaitToComplete blocks the UI thread until the clip ends, so the form does not
@@ -500,7 +500,7 @@ Public Class frmRoundBoard
     ''' visible gets the player's answer copied unchanged. Example: with change at 1, this click
     ''' flips A and copies B, C and D as they are.
     ''' </summary>
-    Private Sub btnSubjectAnswer1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubjectChoice1.Click
+    Private Sub btnSubjectChoice1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubjectChoice1.Click
         ' The flip reads txtAnswerA.Text rather than playerAnswer(0); the True/False handlers set
         ' both together.
         If txtAnswerA.Text = "True" Then
